@@ -1,16 +1,13 @@
 Public Class MainFormTests
-	Private Shared Function MenuItem(form As MainForm, text As String) As ToolStripMenuItem
-		Return form.MainMenuStrip.Items.OfType(Of ToolStripMenuItem)().Single(Function(i) i.Text = text)
-	End Function
-
 	<Fact>
 	Public Sub GoAddsEachTypedAddressToTheHistoryList()
 		Using form As New MainForm()
 			form.Show()
 			Dim address = form.Controls.OfType(Of ComboBox)().Single()
+			Dim go = form.MainMenuStrip.Items.OfType(Of ToolStripMenuItem)().Single(Function(i) i.Text = "Go")
 			For Each typed In {"http://localhost/one", "http://localhost/two"}
 				address.Text = typed
-				MenuItem(form, "Go").PerformClick()
+				go.PerformClick()
 			Next
 			Assert.Equal({"http://localhost/one", "http://localhost/two"}, address.Items.Cast(Of String)())
 		End Using
