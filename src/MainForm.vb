@@ -34,7 +34,7 @@ Public Class MainForm
 	Public Sub GoToolStripMenuItemClick(ByVal sender As Object, ByVal e As EventArgs)
 		
 		' Navigate returns before loading finishes, so the title read below still belongs to the
-		' page already shown.
+		' page already shown; WebBrowser1DocumentCompleted sets the new page's title.
 		webBrowser1.Navigate(comboBox1.Text)
         Me.Text = webBrowser1.DocumentTitle
 		' Every Go adds the typed text, so duplicates and empty entries build up.
@@ -51,7 +51,7 @@ Public Class MainForm
 		
 	End Sub
 	Public Sub WebBrowser1DocumentCompleted(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs)
-
+		Me.Text = webBrowser1.DocumentTitle
 	End Sub
 	Public Sub InternetSettingsToolStripMenuItemClick(ByVal sender As Object, ByVal e As EventArgs)
 		

@@ -46,10 +46,10 @@ Namespace My
          Global.System.Configuration.SettingsManageabilityAttribute(Global.System.Configuration.SettingsManageability.Roaming)>  _
         Public Property Homepage() As String
             Get
-                Return CType(Me(" Homepage"),String)
+                Return CType(Me("Homepage"),String)
             End Get
             Set
-                Me(" Homepage") = value
+                Me("Homepage") = value
             End Set
         End Property
     End Class

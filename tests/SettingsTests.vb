@@ -1,0 +1,6 @@
+Public Class SettingsTests
+	<Fact>
+	Public Sub HomepageSettingReadsItsDefault()
+		Assert.Equal("http://www.google.com", My.Settings.Homepage)
+	End Sub
+End Class
